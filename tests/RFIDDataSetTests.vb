@@ -95,6 +95,16 @@ Public Class RFIDDataSetTests
         Next
     End Sub
 
+    Private Shared Sub AssertRoundTripInBothModes(roundTrip As Func(Of RFIDDataSet, RFIDDataSet))
+        For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
+            Dim ds = Sample()
+            ds.SchemaSerializationMode = mode
+            Dim back = roundTrip(ds)
+            Assert.Equal(Expected, Rows(back.Users))
+            Assert.Same(back.Tables("Users"), back.Users)
+        Next
+    End Sub
+
     Private Shared Function XmlRoundTrip(Of T)(value As T) As T
         Dim serializer As New XmlSerializer(GetType(T))
         Dim text As New StringWriter
@@ -104,13 +114,7 @@ Public Class RFIDDataSetTests
 
     <Fact>
     Public Sub XmlSerializerRoundTrip()
-        For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            Dim ds = Sample()
-            ds.SchemaSerializationMode = mode
-            Dim back = XmlRoundTrip(ds)
-            Assert.Equal(Expected, Rows(back.Users))
-            Assert.Same(back.Tables("Users"), back.Users)
-        Next
+        AssertRoundTripInBothModes(AddressOf XmlRoundTrip)
         Dim table As New RFIDDataSet.UsersDataTable
         table.AddUsersRow("0001", "Ann", "Lee", "Dune")
         table.AddUsersRow("0002", "Bob", "Ray", "Emma")
@@ -127,16 +131,13 @@ Public Class RFIDDataSetTests
 
     <Fact>
     Public Sub FormatterSerialization()
-        For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            Dim ds = Sample()
-            ds.SchemaSerializationMode = mode
-            Dim info As New SerializationInfo(GetType(RFIDDataSet), New FormatterConverter)
-            Dim context As New StreamingContext(StreamingContextStates.All)
-            ds.GetObjectData(info, context)
-            Dim back As New SerializedRFIDDataSet(info, context)
-            Assert.Equal(Expected, Rows(back.Users))
-            Assert.Same(back.Tables("Users"), back.Users)
-        Next
+        AssertRoundTripInBothModes(
+            Function(ds)
+                Dim info As New SerializationInfo(GetType(RFIDDataSet), New FormatterConverter)
+                Dim context As New StreamingContext(StreamingContextStates.All)
+                ds.GetObjectData(info, context)
+                Return New SerializedRFIDDataSet(info, context)
+            End Function)
     End Sub
 
     <Fact>
