@@ -68,7 +68,7 @@ Public Class RFIDDataSetTests
         Dim seen As New List(Of String)
         Dim row As RFIDDataSet.UsersRow = Nothing
         Dim log = Sub(name As String, e As RFIDDataSet.UsersRowChangeEvent)
-                      If row IsNot Nothing Then Assert.Same(row, e.Row)
+                      Assert.Same(row, e.Row)
                       seen.Add($"{name} {e.Action}")
                   End Sub
         AddHandler ds.Users.UsersRowChanging, Sub(s, e) log("Changing", e)
